@@ -10,7 +10,6 @@ Namespace ASP
         Inherits Global.SM_LeadPerDay
 
         Private Shared initialized As Boolean
-        Private Shared stringResource As Object
         Private Shared fileDependencies As Object
 
         <DebuggerNonUserCode()>
@@ -18,7 +17,6 @@ Namespace ASP
             MyBase.New()
             Me.AppRelativeVirtualPath = "~/SM/LeadPerDay.aspx"
             If Not initialized Then
-                stringResource = Me.ReadStringResource()
                 Dim dependencies(7) As String
                 dependencies(0) = "~/SM/LeadPerDay.aspx"
                 dependencies(1) = "~/SM/SMHome.master"
@@ -43,7 +41,7 @@ Namespace ASP
         <DebuggerNonUserCode()>
         Private Sub __BuildControlContent1(ByVal __ctrl As Control)
             Dim parser As IParserAccessor = __ctrl
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(0, 13963, True))
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf))
         End Sub
 
         <DebuggerNonUserCode()>
@@ -678,34 +676,34 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            " & vbCrLf & "              " & vbCrLf & "            "))
             headDiv = __BuildControlDivHead()
             parser.AddParsedSubObject(headDiv)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(13963, 366, True))
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            <heading>" & vbCrLf & "            "))
             regDateInput = __BuildControltxtRegDate()
             parser.AddParsedSubObject(regDateInput)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                     "))
             searchListDivControl = __BuildControlSearchListDiv()
             parser.AddParsedSubObject(searchListDivControl)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(14329, 301, True))
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            </heading>" & vbCrLf & "            "))
             titleDiv = __BuildControltitile()
             parser.AddParsedSubObject(titleDiv)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(14630, 315, True))
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                 "))
             cleanedByInput = __BuildControltxtCleanedBy()
             parser.AddParsedSubObject(cleanedByInput)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(14945, 295, True))
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            </div>" & vbCrLf & "            <div class=""col-xs-6 col-md-6 "">" & vbCrLf & "                <b>Employee</b>" & vbCrLf & "                "))
             empIdInput = __BuildControltxtEmpId()
             parser.AddParsedSubObject(empIdInput)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
             employeeHidden = __BuildControlhidEmployee()
             parser.AddParsedSubObject(employeeHidden)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(15240, 307, True))
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "            </div>" & vbCrLf & "            <div class=""col-xs-6 col-md-6 "">" & vbCrLf & "                <b>Completed Time</b>" & vbCrLf & "                "))
             cleanedTimeInput = __BuildControltxtCleanedTime()
             parser.AddParsedSubObject(cleanedTimeInput)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(15547, 293, True))
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            </div>" & vbCrLf & "            <div class=""col-xs-6 col-md-6"">" & vbCrLf & "                "))
             reqNoLabel = __BuildControllablreqno()
             parser.AddParsedSubObject(reqNoLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
             reqNoHidden = __BuildControlhdnreqno()
             parser.AddParsedSubObject(reqNoHidden)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(15840, 599, True))
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "            </div>" & vbCrLf & "            <div class=""col-xs-6 col-md-6"">" & vbCrLf & "                "))
             saveButton = __BuildControlbtnSave()
             parser.AddParsedSubObject(saveButton)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
@@ -714,7 +712,7 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
             plNoMainHidden = __BuildControlhidClPlNoMain()
             parser.AddParsedSubObject(plNoMainHidden)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(16439, 466, True))
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "            </div>" & vbCrLf & "                <input type=""text"" value="""" id=""hidDataVar"" hidden/>" & vbCrLf & vbCrLf & "               " & vbCrLf & "            </div>" & vbCrLf & "            <div class=""clearfix""></div>" & vbCrLf & "            " & vbCrLf & "            "))
         End Sub
 
         <DebuggerNonUserCode()>
@@ -752,7 +750,6 @@ Namespace ASP
         <DebuggerNonUserCode()>
         Protected Overrides Sub FrameworkInitialize()
             MyBase.FrameworkInitialize()
-            Me.SetStringResourcePointer(stringResource, 0)
             Me.__BuildControlTree(Me)
             Me.AddWrappedFileDependencies(fileDependencies)
             Me.Request.ValidateInput()
