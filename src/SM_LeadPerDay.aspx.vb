@@ -42,6 +42,10 @@ Public Class SM_LeadPerDay
     Protected Sub btnSearchDate_ServerClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnSearchDate.ServerClick
         FillRepeater()
     End Sub
+    Protected Sub grdPatients_PageIndexChanging(ByVal sender As Object, ByVal e As GridViewPageEventArgs) Handles grdPatients.PageIndexChanging
+        grdPatients.PageIndex = e.NewPageIndex
+        FillRepeater()
+    End Sub
 
 #End Region
 
@@ -85,7 +89,7 @@ Public Class SM_LeadPerDay
             End If
         Catch ex As Exception
             _genFun.AddToLogFile("Method : " + System.Reflection.MethodBase.GetCurrentMethod().Name + " , Exception: " + ex.Message + " Exception Path : " + HttpContext.Current.Request.RawUrl, ex, "", "")
-            _genFun.RunScript(Me, "showerror('Error','Failed to load list ');", True)
+            _genFun.RunScript(Me, "ShowError('Error','Failed to load list ');", True)
         Finally
         End Try
     End Sub
