@@ -82,7 +82,8 @@ Public Class SM_LeadPerDay
                 grdPatients.DataBind()
                 DivNoData.Visible = False
             Else
-                grdPatients.DataSource = Nothing
+                ' The empty table, not Nothing: Mono's GridView draws no header row for a Nothing source.
+                grdPatients.DataSource = aTable
                 grdPatients.DataBind()
                 _genFun.RunScript(Me, "$('#DivNoData').show();", True)
                 DivNoData.Visible = True

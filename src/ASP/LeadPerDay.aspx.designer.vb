@@ -198,7 +198,8 @@ Namespace ASP
             Dim container As IDataItemContainer
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             container = CType(target.BindingContainer, IDataItemContainer)
-            target.SetDataBoundString(0, System.Convert.ToString(container.DataItemIndex + 1, CultureInfo.CurrentCulture))
+            ' Mono counts a GridView row's DataItemIndex from the first row of its page, not of the data.
+            target.SetDataBoundString(0, System.Convert.ToString(grdPatients.PageIndex * grdPatients.PageSize + container.DataItemIndex + 1, CultureInfo.CurrentCulture))
         End Sub
 
         <DebuggerNonUserCode()>
