@@ -76,7 +76,7 @@ Public Class SM_LeadPerDay
                 likeClause = likeClause + " and to_date('" + datefrom.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture) + " 23:59:59',  'dd/MM/yyyy hh24:mi:ss')  "
             End If
             aTable = aLeadBll.LeadeSearch(likeClause)
-            If Not IsNothing(aTable) And aTable.Rows.Count > 0 Then
+            If Not IsNothing(aTable) AndAlso aTable.Rows.Count > 0 Then
                 Dim statusText As StringBuilder = New StringBuilder()
                 grdPatients.DataSource = aTable
                 grdPatients.DataBind()
