@@ -1,5 +1,4 @@
 Imports System.Data
-Imports System.Text
 Imports System.Web
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
@@ -12,8 +11,6 @@ Public Class SM_LeadPerDay
 #Region "Function"
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
-            Dim objGenFun As GenFunction = New GenFunction()
-
             If Not IsPostBack Then
 
                 Dim objBillRefundBll As BillRefundBLL = New BillRefundBLL()
@@ -34,7 +31,7 @@ Public Class SM_LeadPerDay
 
             End If
             _genFun.RunScript(Me, "SetDatatable();", False)
-            objGenFun.CheckSession()
+            _genFun.CheckSession()
         Catch ex As Exception
             _genFun.AddToLogFile("Method : " + System.Reflection.MethodBase.GetCurrentMethod().Name + " , Exception: " + ex.Message + " Exception Path : " + HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
@@ -53,7 +50,7 @@ Public Class SM_LeadPerDay
 
     Private Sub FillRepeater()
         Dim aLeadBll As LeadManagementBLL = New LeadManagementBLL()
-        Dim likeClause As String = ""
+        Dim whereClause As String = ""
         Dim aTable As DataTable = New DataTable()
         Dim datefrom As DateTime
         Try
@@ -67,17 +64,16 @@ Public Class SM_LeadPerDay
 
             ' Always limits rows to the session's head office. Apostrophes are doubled so the code
             ' stays inside its SQL string literal.
-            likeClause = " MKLEAD.LDC_MHCODE ='" & Convert.ToString(IIf(Session("HoCode") <> Nothing, Session("HoCode"), "")).Replace("'", "''") & "'"
+            whereClause = " MKLEAD.LDC_MHCODE ='" & Convert.ToString(IIf(Session("HoCode") <> Nothing, Session("HoCode"), "")).Replace("'", "''") & "'"
 
             If txtFdate.Value <> "" Then
                 ' Covers the whole chosen day, 00:00:00 to 23:59:59. InvariantCulture keeps "/" as
                 ' the separator whatever the server culture, so the text matches the to_date mask.
-                likeClause = likeClause + " and MKLEAD.LDD_DATE between to_date('" + datefrom.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture) + " 00:00:00',  'dd/MM/yyyy hh24:mi:ss')"
-                likeClause = likeClause + " and to_date('" + datefrom.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture) + " 23:59:59',  'dd/MM/yyyy hh24:mi:ss')  "
+                whereClause = whereClause + " and MKLEAD.LDD_DATE between to_date('" + datefrom.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture) + " 00:00:00',  'dd/MM/yyyy hh24:mi:ss')"
+                whereClause = whereClause + " and to_date('" + datefrom.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture) + " 23:59:59',  'dd/MM/yyyy hh24:mi:ss')  "
             End If
-            aTable = aLeadBll.LeadeSearch(likeClause)
+            aTable = aLeadBll.LeadeSearch(whereClause)
             If Not IsNothing(aTable) AndAlso aTable.Rows.Count > 0 Then
-                Dim statusText As StringBuilder = New StringBuilder()
                 grdPatients.DataSource = aTable
                 grdPatients.DataBind()
                 DivNoData.Visible = False
@@ -101,8 +97,7 @@ Public Class SM_LeadPerDay
         If IsDBNull(ObjDate) Then
             DateNullCheck = ""
         Else
-            Dim objgenfunc As GenFunction = New GenFunction()
-            DateNullCheck = objgenfunc.GetDateString(CType(ObjDate, Date), "dd/MM/yyyy")
+            DateNullCheck = _genFun.GetDateString(CType(ObjDate, Date), "dd/MM/yyyy")
         End If
     End Function
 
