@@ -158,16 +158,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control4(ByVal __ctrl As TableItemStyle)
-            Dim style As TableItemStyle = __ctrl
-            Dim height As Unit = New Unit(22.0, UnitType.Pixel)
-            style.Height = height
+            __ctrl.Height = New Unit(22.0, UnitType.Pixel)
         End Sub
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control5(ByVal __ctrl As TableItemStyle)
-            Dim style As TableItemStyle = __ctrl
-            Dim height As Unit = New Unit(22.0, UnitType.Pixel)
-            style.Height = height
+            __ctrl.Height = New Unit(22.0, UnitType.Pixel)
         End Sub
 
         <DebuggerNonUserCode()>
@@ -277,9 +273,7 @@ Namespace ASP
         End Function
 
         Public Sub __DataBind__control18(ByVal sender As Object, ByVal e As System.EventArgs)
-            Dim container As IDataItemContainer
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-            container = CType(target.BindingContainer, IDataItemContainer)
             target.SetDataBoundString(0, System.Convert.ToString(Me.Eval("LDC_SLNO"), CultureInfo.CurrentCulture))
         End Sub
 
@@ -295,11 +289,9 @@ Namespace ASP
         End Function
 
         Public Sub __DataBinding__control19(ByVal sender As Object, ByVal e As System.EventArgs)
-            Dim container As IDataItemContainer
             Dim target As Label = CType(sender, Label)
-            container = CType(target.BindingContainer, IDataItemContainer)
-            CType(target, IAttributeAccessor).SetAttribute("title", System.Convert.ToString(Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". " & Me.Eval("LDC_PTNAME"), CultureInfo.CurrentCulture))
-            target.Text = System.Web.HttpUtility.HtmlEncode(System.Convert.ToString(Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". " & Me.Eval("LDC_PTNAME"), CultureInfo.CurrentCulture))
+            CType(target, IAttributeAccessor).SetAttribute("title", Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". " & Me.Eval("LDC_PTNAME"))
+            target.Text = System.Web.HttpUtility.HtmlEncode(Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". " & Me.Eval("LDC_PTNAME"))
         End Sub
 
         <DebuggerNonUserCode()>
@@ -431,7 +423,6 @@ Namespace ASP
         Private Sub __BuildControl__control8(ByVal __ctrl As DataControlFieldCollection)
             Dim serialField As TemplateField = __BuildControl__control9()
             __ctrl.Add(serialField)
-            Dim communicationField, followUpField, statusField, userField As BoundField
             Dim leadDateField As BoundField = __BuildControl__control12()
             __ctrl.Add(leadDateField)
             Dim leadNoField As BoundField = __BuildControl__control13()
@@ -448,13 +439,13 @@ Namespace ASP
             __ctrl.Add(leadTypeField)
             Dim leadTitleField As BoundField = __BuildControl__control25()
             __ctrl.Add(leadTitleField)
-            communicationField = __BuildControl__control26()
+            Dim communicationField As BoundField = __BuildControl__control26()
             __ctrl.Add(communicationField)
-            followUpField = __BuildControl__control27()
+            Dim followUpField As BoundField = __BuildControl__control27()
             __ctrl.Add(followUpField)
-            statusField = __BuildControl__control28()
+            Dim statusField As BoundField = __BuildControl__control28()
             __ctrl.Add(statusField)
-            userField = __BuildControl__control29()
+            Dim userField As BoundField = __BuildControl__control29()
             __ctrl.Add(userField)
         End Sub
 
@@ -474,8 +465,7 @@ Namespace ASP
             grid.PageSize = 10
             grid.GridLines = GridLines.None
             grid.ShowHeaderWhenEmpty = True
-            Dim gridWidth As Unit = New Unit(100.0, UnitType.Percentage)
-            grid.Width = gridWidth
+            grid.Width = New Unit(100.0, UnitType.Percentage)
             __BuildControl__control4(grid.RowStyle)
             __BuildControl__control5(grid.AlternatingRowStyle)
             __BuildControl__control6(grid.PagerSettings)
